@@ -90,11 +90,15 @@ Public Class JobsTests
 
         body.Select(0, 5)
         Main.copy.PerformClick()
-        Main.cut.PerformClick()
-        Assert.Equal(" world", body.Text)
         body.Select(body.TextLength, 0)
         Main.paste.PerformClick()
-        Assert.Equal(" worldHello", body.Text)
+        Assert.Equal("Hello worldHello", body.Text)
+        body.Select(0, 6)
+        Main.cut.PerformClick()
+        Assert.Equal("worldHello", body.Text)
+        body.Select(body.TextLength, 0)
+        Main.paste.PerformClick()
+        Assert.Equal("worldHelloHello ", body.Text)
     End Sub
 
     <Fact>
