@@ -1,8 +1,8 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Each test starts from a new main form, the program's default instance, shown, and the windows it
-''' opened are dropped afterwards, so that no test sees another's addresses or body.
+''' Each test starts from a new main form, the program's default instance, shown; it and the
+''' More e-mails window are dropped afterwards, so that no test sees another's addresses or body.
 ''' </summary>
 Public MustInherit Class FormsTest
     Implements IDisposable
