@@ -164,6 +164,7 @@ Namespace My
         End Property
     End Class
 End Namespace
+
 Namespace My
     
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
