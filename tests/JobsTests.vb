@@ -40,6 +40,9 @@ Public Class JobsTests
         MySettings.Default.Reload()
         Assert.Equal({"me@localhost", "secret", "localhost", "2525"},
                      {MySettings.Default.Email, MySettings.Default.Password, MySettings.Default.smtp, MySettings.Default.smtpPort})
+        Dim saved = Directory.GetFiles(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "user.config", SearchOption.AllDirectories)
+        Assert.All(saved, Sub(file) Assert.DoesNotContain(">secret<", IO.File.ReadAllText(file)))
+        Assert.Contains(saved, Function(file) IO.File.ReadAllText(file).Contains(">me@localhost<"))
     End Sub
 
     <Fact>

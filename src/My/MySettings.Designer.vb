@@ -60,10 +60,16 @@ Namespace My
          Global.System.Configuration.DefaultSettingValueAttribute("pass")>  _
         Public Property Password() As String
             Get
-                Return CType(Me("Password"),String)
+                Try
+                    Return Global.System.Text.Encoding.UTF8.GetString(Global.System.Security.Cryptography.ProtectedData.Unprotect(Global.System.Convert.FromBase64String(CType(Me("Password"),String)), Nothing, Global.System.Security.Cryptography.DataProtectionScope.CurrentUser))
+                Catch ex As Global.System.Exception When TypeOf ex Is Global.System.FormatException OrElse TypeOf ex Is Global.System.Security.Cryptography.CryptographicException
+                    'The default, or a password saved before it was protected, stands in plain text.
+                    Return CType(Me("Password"),String)
+                End Try
             End Get
             Set
-                Me("Password") = value
+                'Saved protected with the user's own key (DPAPI), not in plain text.
+                Me("Password") = Global.System.Convert.ToBase64String(Global.System.Security.Cryptography.ProtectedData.Protect(Global.System.Text.Encoding.UTF8.GetBytes(value), Nothing, Global.System.Security.Cryptography.DataProtectionScope.CurrentUser))
             End Set
         End Property
         
