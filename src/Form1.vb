@@ -40,132 +40,155 @@ Public Class Form1
     ''' not re-enter while a tick is running, so one send finishes before the next tick.
     ''' </summary>
     Private Sub SendMail_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SendMail.Tick
-        ProgressBarSending.Increment(1)
-        If ProgressBarSending.Value = 10 Then
-            ' Reading SendMore's boxes does not require that form to have been shown, because the
-            ' default instance is created on first access.
-            If SendMore.TextBoxSendto2.Text = "" Then
-            Else
-                Dim Message As New System.Net.Mail.MailMessage
-                Message.Subject = TextBoxSubject.Text
-                Message.To.Add(SendMore.TextBoxSendto2.Text)
-                Message.From = New System.Net.Mail.MailAddress(My.Settings.Email)
-                Message.Body = RichTextBoxContent.Text
-                ' Every message gets its own SmtpClient built from My.Settings, so settings
-                ' changed mid-run apply to the next send.
-                Dim smtp As New SmtpClient(My.Settings.smtp)
-                smtp.EnableSsl = True
-                smtp.Credentials = New System.Net.NetworkCredential(My.Settings.Email, My.Settings.Password)
-                smtp.Port = My.Settings.smtpPort
-                smtp.Send(Message)
+        Try
+            ProgressBarSending.Increment(1)
+            If ProgressBarSending.Value = 10 Then
+                ' Reading SendMore's boxes does not require that form to have been shown, because the
+                ' default instance is created on first access.
+                If SendMore.TextBoxSendto2.Text = "" Then
+                Else
+                    Dim Message As New System.Net.Mail.MailMessage
+                    Message.Subject = TextBoxSubject.Text
+                    Message.To.Add(SendMore.TextBoxSendto2.Text)
+                    Message.From = New System.Net.Mail.MailAddress(My.Settings.Email)
+                    Message.Body = RichTextBoxContent.Text
+                    ' Every message gets its own SmtpClient built from My.Settings, so settings
+                    ' changed mid-run apply to the next send.
+                    Dim smtp As New SmtpClient(My.Settings.smtp)
+                    smtp.EnableSsl = True
+                    smtp.Credentials = New System.Net.NetworkCredential(My.Settings.Email, My.Settings.Password)
+                    smtp.Port = My.Settings.smtpPort
+                    smtp.Send(Message)
+                End If
             End If
-        End If
-        If ProgressBarSending.Value = 20 Then
-            If SendMore.TextBoxSendto3.Text = "" Then
-            Else
-                Dim Message As New System.Net.Mail.MailMessage
-                Message.Subject = TextBoxSubject.Text
-                Message.To.Add(SendMore.TextBoxSendto3.Text)
-                Message.From = New System.Net.Mail.MailAddress(My.Settings.Email)
-                Message.Body = RichTextBoxContent.Text
-                Dim smtp As New SmtpClient(My.Settings.smtp)
-                smtp.EnableSsl = True
-                smtp.Credentials = New System.Net.NetworkCredential(My.Settings.Email, My.Settings.Password)
-                smtp.Port = My.Settings.smtpPort
-                smtp.Send(Message)
+            If ProgressBarSending.Value = 20 Then
+                If SendMore.TextBoxSendto3.Text = "" Then
+                Else
+                    Dim Message As New System.Net.Mail.MailMessage
+                    Message.Subject = TextBoxSubject.Text
+                    Message.To.Add(SendMore.TextBoxSendto3.Text)
+                    Message.From = New System.Net.Mail.MailAddress(My.Settings.Email)
+                    Message.Body = RichTextBoxContent.Text
+                    Dim smtp As New SmtpClient(My.Settings.smtp)
+                    smtp.EnableSsl = True
+                    smtp.Credentials = New System.Net.NetworkCredential(My.Settings.Email, My.Settings.Password)
+                    smtp.Port = My.Settings.smtpPort
+                    smtp.Send(Message)
+                End If
             End If
-        End If
-        If ProgressBarSending.Value = 30 Then
-            If SendMore.TextBoxSendto4.Text = "" Then
-            Else
-                Dim Message As New System.Net.Mail.MailMessage
-                Message.Subject = TextBoxSubject.Text
-                Message.To.Add(SendMore.TextBoxSendto4.Text)
-                Message.From = New System.Net.Mail.MailAddress(My.Settings.Email)
-                Message.Body = RichTextBoxContent.Text
-                Dim smtp As New SmtpClient(My.Settings.smtp)
-                smtp.EnableSsl = True
-                smtp.Credentials = New System.Net.NetworkCredential(My.Settings.Email, My.Settings.Password)
-                smtp.Port = My.Settings.smtpPort
-                smtp.Send(Message)
+            If ProgressBarSending.Value = 30 Then
+                If SendMore.TextBoxSendto4.Text = "" Then
+                Else
+                    Dim Message As New System.Net.Mail.MailMessage
+                    Message.Subject = TextBoxSubject.Text
+                    Message.To.Add(SendMore.TextBoxSendto4.Text)
+                    Message.From = New System.Net.Mail.MailAddress(My.Settings.Email)
+                    Message.Body = RichTextBoxContent.Text
+                    Dim smtp As New SmtpClient(My.Settings.smtp)
+                    smtp.EnableSsl = True
+                    smtp.Credentials = New System.Net.NetworkCredential(My.Settings.Email, My.Settings.Password)
+                    smtp.Port = My.Settings.smtpPort
+                    smtp.Send(Message)
+                End If
             End If
-        End If
-        If ProgressBarSending.Value = 40 Then
-            If SendMore.TextBoxSendto5.Text = "" Then
-            Else
-                Dim Message As New System.Net.Mail.MailMessage
-                Message.Subject = TextBoxSubject.Text
-                Message.To.Add(SendMore.TextBoxSendto5.Text)
-                Message.From = New System.Net.Mail.MailAddress(My.Settings.Email)
-                Message.Body = RichTextBoxContent.Text
-                Dim smtp As New SmtpClient(My.Settings.smtp)
-                smtp.EnableSsl = True
-                smtp.Credentials = New System.Net.NetworkCredential(My.Settings.Email, My.Settings.Password)
-                smtp.Port = My.Settings.smtpPort
-                smtp.Send(Message)
+            If ProgressBarSending.Value = 40 Then
+                If SendMore.TextBoxSendto5.Text = "" Then
+                Else
+                    Dim Message As New System.Net.Mail.MailMessage
+                    Message.Subject = TextBoxSubject.Text
+                    Message.To.Add(SendMore.TextBoxSendto5.Text)
+                    Message.From = New System.Net.Mail.MailAddress(My.Settings.Email)
+                    Message.Body = RichTextBoxContent.Text
+                    Dim smtp As New SmtpClient(My.Settings.smtp)
+                    smtp.EnableSsl = True
+                    smtp.Credentials = New System.Net.NetworkCredential(My.Settings.Email, My.Settings.Password)
+                    smtp.Port = My.Settings.smtpPort
+                    smtp.Send(Message)
+                End If
             End If
-        End If
-        If ProgressBarSending.Value = 50 Then
-            If SendMore.TextBoxSendto6.Text = "" Then
-            Else
-                Dim Message As New System.Net.Mail.MailMessage
-                Message.Subject = TextBoxSubject.Text
-                Message.To.Add(SendMore.TextBoxSendto6.Text)
-                Message.From = New System.Net.Mail.MailAddress(My.Settings.Email)
-                Message.Body = RichTextBoxContent.Text
-                Dim smtp As New SmtpClient(My.Settings.smtp)
-                smtp.EnableSsl = True
-                smtp.Credentials = New System.Net.NetworkCredential(My.Settings.Email, My.Settings.Password)
-                smtp.Port = My.Settings.smtpPort
-                smtp.Send(Message)
+            If ProgressBarSending.Value = 50 Then
+                If SendMore.TextBoxSendto6.Text = "" Then
+                Else
+                    Dim Message As New System.Net.Mail.MailMessage
+                    Message.Subject = TextBoxSubject.Text
+                    Message.To.Add(SendMore.TextBoxSendto6.Text)
+                    Message.From = New System.Net.Mail.MailAddress(My.Settings.Email)
+                    Message.Body = RichTextBoxContent.Text
+                    Dim smtp As New SmtpClient(My.Settings.smtp)
+                    smtp.EnableSsl = True
+                    smtp.Credentials = New System.Net.NetworkCredential(My.Settings.Email, My.Settings.Password)
+                    smtp.Port = My.Settings.smtpPort
+                    smtp.Send(Message)
+                End If
             End If
-        End If
-        If ProgressBarSending.Value = 60 Then
-            If SendMore.TextBoxSendto7.Text = "" Then
-            Else
-                Dim Message As New System.Net.Mail.MailMessage
-                Message.Subject = TextBoxSubject.Text
-                Message.To.Add(SendMore.TextBoxSendto7.Text)
-                Message.From = New System.Net.Mail.MailAddress(My.Settings.Email)
-                Message.Body = RichTextBoxContent.Text
-                Dim smtp As New SmtpClient(My.Settings.smtp)
-                smtp.EnableSsl = True
-                smtp.Credentials = New System.Net.NetworkCredential(My.Settings.Email, My.Settings.Password)
-                smtp.Port = My.Settings.smtpPort
-                smtp.Send(Message)
+            If ProgressBarSending.Value = 60 Then
+                If SendMore.TextBoxSendto7.Text = "" Then
+                Else
+                    Dim Message As New System.Net.Mail.MailMessage
+                    Message.Subject = TextBoxSubject.Text
+                    Message.To.Add(SendMore.TextBoxSendto7.Text)
+                    Message.From = New System.Net.Mail.MailAddress(My.Settings.Email)
+                    Message.Body = RichTextBoxContent.Text
+                    Dim smtp As New SmtpClient(My.Settings.smtp)
+                    smtp.EnableSsl = True
+                    smtp.Credentials = New System.Net.NetworkCredential(My.Settings.Email, My.Settings.Password)
+                    smtp.Port = My.Settings.smtpPort
+                    smtp.Send(Message)
+                End If
             End If
-        End If
-        If ProgressBarSending.Value = 70 Then
-            If SendMore.TextBoxSendto8.Text = "" Then
-            Else
-                Dim Message As New System.Net.Mail.MailMessage
-                Message.Subject = TextBoxSubject.Text
-                Message.To.Add(SendMore.TextBoxSendto8.Text)
-                Message.From = New System.Net.Mail.MailAddress(My.Settings.Email)
-                Message.Body = RichTextBoxContent.Text
-                Dim smtp As New SmtpClient(My.Settings.smtp)
-                smtp.EnableSsl = True
-                smtp.Credentials = New System.Net.NetworkCredential(My.Settings.Email, My.Settings.Password)
-                smtp.Port = My.Settings.smtpPort
-                smtp.Send(Message)
+            If ProgressBarSending.Value = 70 Then
+                If SendMore.TextBoxSendto8.Text = "" Then
+                Else
+                    Dim Message As New System.Net.Mail.MailMessage
+                    Message.Subject = TextBoxSubject.Text
+                    Message.To.Add(SendMore.TextBoxSendto8.Text)
+                    Message.From = New System.Net.Mail.MailAddress(My.Settings.Email)
+                    Message.Body = RichTextBoxContent.Text
+                    Dim smtp As New SmtpClient(My.Settings.smtp)
+                    smtp.EnableSsl = True
+                    smtp.Credentials = New System.Net.NetworkCredential(My.Settings.Email, My.Settings.Password)
+                    smtp.Port = My.Settings.smtpPort
+                    smtp.Send(Message)
+                End If
             End If
-        End If
 
-        ' The main recipient always goes last, after all extra recipients, with no blank check
-        ' here because the click handler already rejected a blank one.
-        If ProgressBarSending.Value = 85 Then
-            Dim Message As New System.Net.Mail.MailMessage
-            Message.Subject = TextBoxSubject.Text
-            Message.To.Add(TextBoxSendMailTo.Text)
-            Message.From = New System.Net.Mail.MailAddress(My.Settings.Email)
-            Message.Body = RichTextBoxContent.Text
-            Dim smtp As New SmtpClient(My.Settings.smtp)
-            smtp.EnableSsl = True
-            smtp.Credentials = New System.Net.NetworkCredential(My.Settings.Email, My.Settings.Password)
-            smtp.Port = My.Settings.smtpPort
-            smtp.Send(Message)
-        End If
-        If ProgressBarSending.Value = 100 Then
+            ' The main recipient always goes last, after all extra recipients, with no blank check
+            ' here because the click handler already rejected a blank one.
+            If ProgressBarSending.Value = 85 Then
+                Dim Message As New System.Net.Mail.MailMessage
+                Message.Subject = TextBoxSubject.Text
+                Message.To.Add(TextBoxSendMailTo.Text)
+                Message.From = New System.Net.Mail.MailAddress(My.Settings.Email)
+                Message.Body = RichTextBoxContent.Text
+                Dim smtp As New SmtpClient(My.Settings.smtp)
+                smtp.EnableSsl = True
+                smtp.Credentials = New System.Net.NetworkCredential(My.Settings.Email, My.Settings.Password)
+                smtp.Port = My.Settings.smtpPort
+                smtp.Send(Message)
+            End If
+            If ProgressBarSending.Value = 100 Then
+                SendMail.Stop()
+                TextBoxSendMailTo.Enabled = True
+                TextBoxSubject.Enabled = True
+                RichTextBoxContent.EnableAutoDragDrop = True
+                BTNSendMail.Enabled = True
+                ToolStripSettings.Enabled = True
+                ToolStrip1.Enabled = True
+                BTNSendMore.Enabled = True
+                BTNSendMoreEmails.Enabled = True
+                ' The list joins all eight boxes with spaces, blank ones included, so skipped
+                ' recipients leave extra spaces.
+                MsgBox("Your E-mail was send to " & TextBoxSendMailTo.Text & " " & SendMore.TextBoxSendto2.Text & " " & SendMore.TextBoxSendto3.Text & " " & SendMore.TextBoxSendto4.Text & " " & SendMore.TextBoxSendto5.Text & " " & SendMore.TextBoxSendto6.Text & " " & SendMore.TextBoxSendto7.Text & " " & SendMore.TextBoxSendto8.Text & "!", MsgBoxStyle.Information)
+                ' Closing the default SendMore instance disposes it. The next access builds a fresh
+                ' one, so extra addresses are not carried into the next send.
+                SendMore.Close()
+                ' Resetting to 0 lets the checkpoints fire again on the next send. Without it, the
+                ' value would stay at 100 and the next run would go straight to wrap-up.
+                ProgressBarSending.Value = 0
+            End If
+        Catch ex As Exception
+            ' A refused login, a lost connection or a malformed address ends the run: the window
+            ' is unlocked and the error is shown in place of the end-of-run message.
             SendMail.Stop()
             TextBoxSendMailTo.Enabled = True
             TextBoxSubject.Enabled = True
@@ -175,16 +198,9 @@ Public Class Form1
             ToolStrip1.Enabled = True
             BTNSendMore.Enabled = True
             BTNSendMoreEmails.Enabled = True
-            ' The list joins all eight boxes with spaces, blank ones included, so skipped
-            ' recipients leave extra spaces.
-            MsgBox("Your E-mail was send to " & TextBoxSendMailTo.Text & " " & SendMore.TextBoxSendto2.Text & " " & SendMore.TextBoxSendto3.Text & " " & SendMore.TextBoxSendto4.Text & " " & SendMore.TextBoxSendto5.Text & " " & SendMore.TextBoxSendto6.Text & " " & SendMore.TextBoxSendto7.Text & " " & SendMore.TextBoxSendto8.Text & "!", MsgBoxStyle.Information)
-            ' Closing the default SendMore instance disposes it. The next access builds a fresh
-            ' one, so extra addresses are not carried into the next send.
-            SendMore.Close()
-            ' Resetting to 0 lets the checkpoints fire again on the next send. Without it, the
-            ' value would stay at 100 and the next run would go straight to wrap-up.
             ProgressBarSending.Value = 0
-        End If
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        End Try
 
     End Sub
     Private Sub Undo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Undo.Click

@@ -51,6 +51,26 @@ Public Class SendTests
     End Sub
 
     <Fact>
+    Public Sub SendWithARefusedLoginShowsTheErrorAndUnlocksTheWindow()
+        Dim before = Delivered().Length
+        MySettings.Default.Password = "wrong"
+        Main.TextBoxSendMailTo.Text = "main@localhost"
+
+        Dim shown = MessagesShownBy(
+            Sub()
+                Main.BTNSendMail.PerformClick()
+                Do While Main.SendMail.Enabled
+                    Application.DoEvents()
+                Loop
+            End Sub)
+
+        Assert.Contains("535", Assert.Single(shown))
+        Assert.Equal(before, Delivered().Length)
+        Assert.True(Main.BTNSendMail.Enabled AndAlso Main.TextBoxSubject.Enabled AndAlso Main.ToolStrip1.Enabled)
+        Assert.Equal(0, Main.ProgressBarSending.Value)
+    End Sub
+
+    <Fact>
     Public Sub SendWithNoAddressWarnsAndSendsNothing()
         Dim before = Delivered().Length
         Main.TextBoxSendMailTo.Text = ""
