@@ -1,11 +1,11 @@
 Imports System.Net.Mail
 Public Class Form1
 
-    Private Sub ToolStripLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSettings.Click
+    Private Sub ToolStripSettings_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripSettings.Click
         Settings.Show()
     End Sub
 
-    Private Sub ToolStripLabel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripAbout.Click
+    Private Sub ToolStripAbout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripAbout.Click
         About.Show()
     End Sub
 
