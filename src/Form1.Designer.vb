@@ -37,8 +37,8 @@ Partial Class Form1
         Me.copy = New System.Windows.Forms.ToolStripButton()
         Me.cut = New System.Windows.Forms.ToolStripButton()
         Me.paste = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton1 = New System.Windows.Forms.ToolStripButton()
-        Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripDate = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripTime = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
         Me.RichTextBoxContent = New System.Windows.Forms.RichTextBox()
         Me.BTNSendMail = New System.Windows.Forms.Button()
@@ -59,7 +59,7 @@ Partial Class Form1
         'ToolStrip1
         '
         Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator3, Me.ToolStripSettings, Me.ToolStripSeparator1, Me.ToolStripAbout, Me.ToolStripSeparator2, Me.ToolStripTemplates, Me.ToolStripSeparator5, Me.Undo, Me.redo, Me.copy, Me.cut, Me.paste, Me.ToolStripButton1, Me.ToolStripButton2, Me.ToolStripSeparator4})
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripSeparator3, Me.ToolStripSettings, Me.ToolStripSeparator1, Me.ToolStripAbout, Me.ToolStripSeparator2, Me.ToolStripTemplates, Me.ToolStripSeparator5, Me.Undo, Me.redo, Me.copy, Me.cut, Me.paste, Me.ToolStripDate, Me.ToolStripTime, Me.ToolStripSeparator4})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
         Me.ToolStrip1.Name = "ToolStrip1"
         Me.ToolStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -153,23 +153,23 @@ Partial Class Form1
         Me.paste.Size = New System.Drawing.Size(23, 22)
         Me.paste.Text = "Paste"
         '
-        'ToolStripButton1
+        'ToolStripDate
         '
-        Me.ToolStripButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton1.Image = CType(resources.GetObject("ToolStripButton1.Image"), System.Drawing.Image)
-        Me.ToolStripButton1.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton1.Name = "ToolStripButton1"
-        Me.ToolStripButton1.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripButton1.Text = "Add date from today"
+        Me.ToolStripDate.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ToolStripDate.Image = CType(resources.GetObject("ToolStripDate.Image"), System.Drawing.Image)
+        Me.ToolStripDate.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripDate.Name = "ToolStripDate"
+        Me.ToolStripDate.Size = New System.Drawing.Size(23, 22)
+        Me.ToolStripDate.Text = "Add date from today"
         '
-        'ToolStripButton2
+        'ToolStripTime
         '
-        Me.ToolStripButton2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButton2.Image = CType(resources.GetObject("ToolStripButton2.Image"), System.Drawing.Image)
-        Me.ToolStripButton2.ImageTransparentColor = System.Drawing.Color.Magenta
-        Me.ToolStripButton2.Name = "ToolStripButton2"
-        Me.ToolStripButton2.Size = New System.Drawing.Size(23, 22)
-        Me.ToolStripButton2.Text = "Add actuel time"
+        Me.ToolStripTime.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ToolStripTime.Image = CType(resources.GetObject("ToolStripTime.Image"), System.Drawing.Image)
+        Me.ToolStripTime.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripTime.Name = "ToolStripTime"
+        Me.ToolStripTime.Size = New System.Drawing.Size(23, 22)
+        Me.ToolStripTime.Text = "Add actuel time"
         '
         'ToolStripSeparator4
         '
@@ -322,9 +322,9 @@ Partial Class Form1
     Friend WithEvents TextBoxSubject As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents SendMail As System.Windows.Forms.Timer
-    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripDate As System.Windows.Forms.ToolStripButton
     Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
-    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripTime As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
     Friend WithEvents ProgressBarSending As System.Windows.Forms.ToolStripProgressBar
     Friend WithEvents ToolStripTemplates As System.Windows.Forms.ToolStripLabel

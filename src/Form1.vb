@@ -218,7 +218,7 @@ Public Class Form1
     Private Sub paste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles paste.Click
         RichTextBoxContent.Paste()
     End Sub
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+    Private Sub ToolStripDate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripDate.Click
         ' The text is appended at the end, not at the caret. The "/" in the format is the
         ' culture's date separator, and day and month are zero-padded, e.g. day 5 of month 3 gives
         ' 05/03 followed by the separator and the four-digit year.
@@ -226,7 +226,7 @@ Public Class Form1
         RichTextBoxContent.Text += " " & truedate
 
     End Sub
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+    Private Sub ToolStripTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTime.Click
         ' HH is a 24-hour clock, so 3:07 PM gives 15:07.
         Dim truetime As String = DateTime.Now.ToString("HH:mm")
         RichTextBoxContent.Text += " " & truetime

@@ -107,9 +107,9 @@ Public Class JobsTests
     <Fact>
     Public Sub DateAndTimeButtonsAppendToTheBody()
         Main.RichTextBoxContent.Text = "Sent on"
-        Main.ToolStripButton1.PerformClick()
+        Main.ToolStripDate.PerformClick()
         Assert.Equal("Sent on " & Date.Now.ToString("dd/MM/yyyy"), Main.RichTextBoxContent.Text)
-        Main.ToolStripButton2.PerformClick()
+        Main.ToolStripTime.PerformClick()
         Assert.Matches("^Sent on \S+ ([01][0-9]|2[0-3]):[0-5][0-9]$", Main.RichTextBoxContent.Text)
     End Sub
 
