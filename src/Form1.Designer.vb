@@ -50,7 +50,7 @@ Partial Class Form1
         Me.StatusStrip1 = New System.Windows.Forms.StatusStrip()
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.ProgressBarSending = New System.Windows.Forms.ToolStripProgressBar()
-        Me.BTNSendMore = New System.Windows.Forms.Button()
+        Me.BTNContacts = New System.Windows.Forms.Button()
         Me.BTNSendMoreEmails = New System.Windows.Forms.Button()
         Me.ToolStrip1.SuspendLayout()
         Me.StatusStrip1.SuspendLayout()
@@ -253,15 +253,15 @@ Partial Class Form1
         Me.ProgressBarSending.Name = "ProgressBarSending"
         Me.ProgressBarSending.Size = New System.Drawing.Size(100, 16)
         '
-        'BTNSendMore
+        'BTNContacts
         '
-        Me.BTNSendMore.BackgroundImage = CType(resources.GetObject("BTNSendMore.BackgroundImage"), System.Drawing.Image)
-        Me.BTNSendMore.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
-        Me.BTNSendMore.Location = New System.Drawing.Point(261, 42)
-        Me.BTNSendMore.Name = "BTNSendMore"
-        Me.BTNSendMore.Size = New System.Drawing.Size(24, 26)
-        Me.BTNSendMore.TabIndex = 9
-        Me.BTNSendMore.UseVisualStyleBackColor = True
+        Me.BTNContacts.BackgroundImage = CType(resources.GetObject("BTNContacts.BackgroundImage"), System.Drawing.Image)
+        Me.BTNContacts.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.BTNContacts.Location = New System.Drawing.Point(261, 42)
+        Me.BTNContacts.Name = "BTNContacts"
+        Me.BTNContacts.Size = New System.Drawing.Size(24, 26)
+        Me.BTNContacts.TabIndex = 9
+        Me.BTNContacts.UseVisualStyleBackColor = True
         '
         'BTNSendMoreEmails
         '
@@ -280,7 +280,7 @@ Partial Class Form1
         Me.BackColor = System.Drawing.SystemColors.ControlDark
         Me.ClientSize = New System.Drawing.Size(447, 342)
         Me.Controls.Add(Me.BTNSendMoreEmails)
-        Me.Controls.Add(Me.BTNSendMore)
+        Me.Controls.Add(Me.BTNContacts)
         Me.Controls.Add(Me.StatusStrip1)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.TextBoxSubject)
@@ -329,7 +329,7 @@ Partial Class Form1
     Friend WithEvents ProgressBarSending As System.Windows.Forms.ToolStripProgressBar
     Friend WithEvents ToolStripTemplates As System.Windows.Forms.ToolStripLabel
     Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
-    Friend WithEvents BTNSendMore As System.Windows.Forms.Button
+    Friend WithEvents BTNContacts As System.Windows.Forms.Button
     Friend WithEvents BTNSendMoreEmails As System.Windows.Forms.Button
 
 End Class

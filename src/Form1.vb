@@ -27,7 +27,7 @@ Public Class Form1
             BTNSendMail.Enabled = False
             ToolStripSettings.Enabled = False
             ToolStrip1.Enabled = False
-            BTNSendMore.Enabled = False
+            BTNContacts.Enabled = False
             BTNSendMoreEmails.Enabled = False
         End If
 
@@ -174,7 +174,7 @@ Public Class Form1
                 BTNSendMail.Enabled = True
                 ToolStripSettings.Enabled = True
                 ToolStrip1.Enabled = True
-                BTNSendMore.Enabled = True
+                BTNContacts.Enabled = True
                 BTNSendMoreEmails.Enabled = True
                 ' The list joins all eight boxes with spaces, blank ones included, so skipped
                 ' recipients leave extra spaces.
@@ -196,7 +196,7 @@ Public Class Form1
             BTNSendMail.Enabled = True
             ToolStripSettings.Enabled = True
             ToolStrip1.Enabled = True
-            BTNSendMore.Enabled = True
+            BTNContacts.Enabled = True
             BTNSendMoreEmails.Enabled = True
             ProgressBarSending.Value = 0
             MsgBox(ex.Message, MsgBoxStyle.Critical)
@@ -236,7 +236,7 @@ Public Class Form1
         Templates.Show()
     End Sub
 
-    Private Sub BTNSendMore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNSendMore.Click
+    Private Sub BTNContacts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNContacts.Click
         Contacts.Show()
     End Sub
 

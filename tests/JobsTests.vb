@@ -55,7 +55,7 @@ Public Class JobsTests
     <Fact>
     Public Sub ContactsShowsAndSavesTheContacts()
         MySettings.Default.Contacts = "Ann <ann@localhost>"
-        Main.BTNSendMore.PerformClick()
+        Main.BTNContacts.PerformClick()
         Dim window = MyProject.Forms.Contacts
         Assert.Equal("Ann <ann@localhost>", window.RichtextboxContacts.Text)
 
