@@ -38,7 +38,7 @@ Partial Class SendMore
         Me.TextBoxSendto2 = New System.Windows.Forms.TextBox
         Me.Label2 = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.BTNApply = New System.Windows.Forms.Button
         Me.GroupBox1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -177,14 +177,14 @@ Partial Class SendMore
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "Send to:"
         '
-        'Button1
+        'BTNApply
         '
-        Me.Button1.Location = New System.Drawing.Point(8, 224)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(256, 29)
-        Me.Button1.TabIndex = 1
-        Me.Button1.Text = "Apply"
-        Me.Button1.UseVisualStyleBackColor = True
+        Me.BTNApply.Location = New System.Drawing.Point(8, 224)
+        Me.BTNApply.Name = "BTNApply"
+        Me.BTNApply.Size = New System.Drawing.Size(256, 29)
+        Me.BTNApply.TabIndex = 1
+        Me.BTNApply.Text = "Apply"
+        Me.BTNApply.UseVisualStyleBackColor = True
         '
         'SendMore
         '
@@ -192,7 +192,7 @@ Partial Class SendMore
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.SystemColors.ButtonShadow
         Me.ClientSize = New System.Drawing.Size(272, 258)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.BTNApply)
         Me.Controls.Add(Me.GroupBox1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedToolWindow
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -221,5 +221,5 @@ Partial Class SendMore
     Friend WithEvents TextBoxSendto2 As System.Windows.Forms.TextBox
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents BTNApply As System.Windows.Forms.Button
 End Class

@@ -72,7 +72,7 @@ Public Class JobsTests
         Assert.True(window.Visible)
         window.TextBoxSendto2.Text = "two@localhost"
         window.TextBoxSendto8.Text = "eight@localhost"
-        window.Button1.PerformClick()
+        window.BTNApply.PerformClick()
 
         Assert.False(window.Visible)
         Assert.Same(window, MyProject.Forms.SendMore)

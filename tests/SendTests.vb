@@ -27,7 +27,7 @@ Public Class SendTests
         Main.BTNSendMoreEmails.PerformClick()
         MyProject.Forms.SendMore.TextBoxSendto3.Text = "three@localhost"
         MyProject.Forms.SendMore.TextBoxSendto6.Text = "six@localhost"
-        MyProject.Forms.SendMore.Button1.PerformClick()
+        MyProject.Forms.SendMore.BTNApply.PerformClick()
 
         Dim shown = MessagesShownBy(
             Sub()
