@@ -222,14 +222,12 @@ Public Class Form1
         ' The text is appended at the end, not at the caret. The "/" in the format is the
         ' culture's date separator, and day and month are zero-padded, e.g. day 5 of month 3 gives
         ' 05/03 followed by the separator and the four-digit year.
-        Dim truedate As String = String.Format("{0:dd/MM/yyyy}", DateTime.Now)
-        RichTextBoxContent.Text += " " & truedate
+        RichTextBoxContent.Text += " " & String.Format("{0:dd/MM/yyyy}", DateTime.Now)
 
     End Sub
     Private Sub ToolStripTime_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTime.Click
         ' HH is a 24-hour clock, so 3:07 PM gives 15:07.
-        Dim truetime As String = DateTime.Now.ToString("HH:mm")
-        RichTextBoxContent.Text += " " & truetime
+        RichTextBoxContent.Text += " " & DateTime.Now.ToString("HH:mm")
     End Sub
 
     Private Sub ToolStripTemplates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTemplates.Click
